@@ -92,8 +92,9 @@ Namespace Mitov.PlotLab
                 If n < 2 Then Continue For
                 Dim xs = Enumerable.Range(0, n).Select(Function(i) data.GetDrawXData(i)).ToArray()
                 Dim ys = Enumerable.Range(0, n).Select(Function(i) data.GetDrawYData(i)).ToArray()
-                Dim xSpan = Math.Max(xs.Max() - xs.Min(), 1.0E-300), ySpan = Math.Max(ys.Max() - ys.Min(), 1.0E-300)
-                Dim points = Enumerable.Range(0, n).Select(Function(i) New PointF(CSng(area.Left + (xs(i) - xs.Min()) / xSpan * area.Width), CSng(area.Bottom - (ys(i) - ys.Min()) / ySpan * area.Height))).ToArray()
+                Dim xMin = xs.Min(), yMin = ys.Min()
+                Dim xSpan = Math.Max(xs.Max() - xMin, 1.0E-300), ySpan = Math.Max(ys.Max() - yMin, 1.0E-300)
+                Dim points = Enumerable.Range(0, n).Select(Function(i) New PointF(CSng(area.Left + (xs(i) - xMin) / xSpan * area.Width), CSng(area.Bottom - (ys(i) - yMin) / ySpan * area.Height))).ToArray()
                 Using pen As New Pen(channel.Color)
                     e.Graphics.DrawLines(pen, points)
                 End Using
