@@ -20,12 +20,10 @@ Namespace Mitov.AudioLab
         ' The WAV file that stands in for the capture device.
         Public Property FileName As String = Environment.GetEnvironmentVariable("TURBOMONITOR_WAV")
 
-        ' Shows the device dialog; a test may answer it in the user's place.
-        Public Shared Property AnswerDialog As Func(Of OpenFileDialog, DialogResult) = Function(dialog) dialog.ShowDialog()
-
+        ' The device dialog: the WAV file picked becomes the device; Cancel keeps the one in use.
         Public Sub ShowDeviceSelctDialog()
-            Using dialog As New OpenFileDialog With {.Filter = "WAV files (*.wav)|*.wav", .FileName = FileName}
-                If AnswerDialog(dialog) = DialogResult.OK Then FileName = dialog.FileName
+            Using dialog As New OpenFileDialog With {.Filter = "WAV files (*.wav)|*.wav", .Title = "Capture device"}
+                If dialog.ShowDialog() = DialogResult.OK Then FileName = dialog.FileName
             End Using
         End Sub
     End Class
@@ -59,6 +57,11 @@ Namespace Mitov.AudioLab
             Pump.Stop()
             Reader?.Dispose()
             Reader = Nothing
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            [Stop]()
+            MyBase.Dispose(disposing)
         End Sub
 
         ' Sends the buffers that the time since Start is due, a few at most per tick.
