@@ -53,7 +53,7 @@ Namespace Mitov.SignalLab
     Partial Public Class BandPass
         Inherits Mitov.BasicLab.BasicComponent
 
-        ' Four sections a side, so that a tone outside the band is lost in the noise.
+        ' Four sections a side: eighth-order Butterworth edges, flat inside the band and steep outside.
         Private Const Sections As Integer = 4
         Private Filters As New List(Of BiQuadFilter)
         Private Design As String
@@ -72,9 +72,10 @@ Namespace Mitov.SignalLab
             If wanted <> Design Then
                 Design = wanted
                 Filters.Clear()
-                For i = 1 To Sections
-                    If FreqLow > 0 Then Filters.Add(BiQuadFilter.HighPassFilter(CSng(buffer.SampleRate), CSng(FreqLow), 0.7071F))
-                    If FreqHigh < buffer.SampleRate / 2 Then Filters.Add(BiQuadFilter.LowPassFilter(CSng(buffer.SampleRate), CSng(FreqHigh), 0.7071F))
+                For k = 1 To Sections
+                    Dim q = CSng(1 / (2 * Math.Cos((2 * k - 1) * Math.PI / (4 * Sections))))
+                    If FreqLow > 0 Then Filters.Add(BiQuadFilter.HighPassFilter(CSng(buffer.SampleRate), CSng(FreqLow), q))
+                    If FreqHigh < buffer.SampleRate / 2 Then Filters.Add(BiQuadFilter.LowPassFilter(CSng(buffer.SampleRate), CSng(FreqHigh), q))
                 Next
             End If
             Dim output(buffer.Data.Length - 1) As Double

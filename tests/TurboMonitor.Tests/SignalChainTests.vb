@@ -36,10 +36,12 @@ Public Class SignalChainTests
 
             form.Raw.SelectedIndex = 1
             Pump(0.3)
-            Using picture As New Bitmap(form.Waterfall1.Width, form.Waterfall1.Height)
-                form.Waterfall1.DrawToBitmap(picture, New Rectangle(Point.Empty, picture.Size))
-                Assert.Contains(Enumerable.Range(0, picture.Width), Function(x) picture.GetPixel(x, 0).ToArgb() <> Color.Black.ToArgb())
-            End Using
+            For Each waterfall In {form.Waterfall1, form.Waterfall2}
+                Using picture As New Bitmap(waterfall.Width, waterfall.Height)
+                    waterfall.DrawToBitmap(picture, New Rectangle(Point.Empty, picture.Size))
+                    Assert.Contains(Enumerable.Range(0, picture.Width), Function(x) picture.GetPixel(x, 0).ToArgb() <> Color.Black.ToArgb())
+                End Using
+            Next
         End Using
     End Sub
 
@@ -58,6 +60,58 @@ Public Class SignalChainTests
             form.Button3.PerformClick()
             Pump(1.5)
             Assert.True(form.Comp_Response.Channels(0).Data.GetDrawSize() > responses)
+        End Using
+    End Sub
+
+    Private Shared Function Level(scope As Mitov.PlotLab.Scope, index As Integer) As Double
+        Return scope.Channels(0).Data.GetDrawYData(index)
+    End Function
+
+    <Fact>
+    Sub TheHardwareBandPassDropsATuneOutsideIt()
+        Using form = OpenForm(WriteWav(44100, 186 * Bin, 557 * Bin, Amplitude))
+            form.FreqLow.Text = "500"
+            form.FreqHigh.Text = "1500"
+            form.Button3.PerformClick()
+            Pump(2)
+            Assert.Equal(Amplitude * 3.55, Level(form.Compressor, 186), Amplitude * 0.1)
+            Assert.True(Level(form.Turbine, 557) < Amplitude * 3.55 * 0.01)
+            Assert.Equal(500.0, form.BandPass2.FreqLow)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub TheWindowChoiceShapesTheSpectrum()
+        Using form = OpenForm(WriteWav(44100, 186 * Bin, 557 * Bin, Amplitude))
+            form.FFT_Cal.Text = "1"
+            form.FFTWindow.Text = "Hanning"
+            form.Button3.PerformClick()
+            Pump(2)
+            ' A Hann window halves a tone on a bin and puts a quarter on each neighbour.
+            Assert.Equal(Amplitude / 2, Level(form.Compressor, 186), Amplitude * 0.01)
+            Assert.Equal(Amplitude / 4, Level(form.Compressor, 187), Amplitude * 0.01)
+
+            form.FFTWindow.Text = "Kaiser"
+            form.Button3.PerformClick()
+            Pump(1)
+            Assert.Equal(Mitov.BasicLab.ExtendedWindowType.Kaiser, form.Fourier2.WindowType)
+            form.Button4.PerformClick()
+            form.FFTWindow.Text = "Unknown"
+            form.Button3.PerformClick()
+            Assert.Equal(Mitov.BasicLab.ExtendedWindowType.Kaiser, form.Fourier1.WindowType)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub TheGaugesAverageTheLastRmsAverageValues()
+        ' Two silent transform blocks, then the tones: the averages of three step up in thirds.
+        Using form = OpenForm(WriteWav(44100, 186 * Bin, 557 * Bin, Amplitude, 2 * 8192))
+            form.RMS_Average.Text = "3"
+            form.Button3.PerformClick()
+            Pump(2)
+            Dim data = form.Comp_Response.Channels(0).Data
+            Dim full = Amplitude / 64 / 100
+            Assert.Equal({0, 0, full / 3, full * 2 / 3, full}, Enumerable.Range(0, 5).Select(Function(i) Math.Round(data.GetDrawYData(i) / full * 3) * full / 3))
         End Using
     End Sub
 
