@@ -55,6 +55,7 @@ Public Class SaveDataTests
     <Fact>
     Sub ClearDataEmptiesTheResponsesAndKeepsTheSpectra()
         Dim csv = IO.Path.Combine(IO.Path.GetTempPath(), "cleared.csv")
+        IO.File.Delete(csv)
         Using form = OpenForm(WriteWav(44100, 1000, 3000, 10000)), dialogs As New DialogAnswerer(csv)
             form.Button3.PerformClick()
             Pump(2)
