@@ -45,7 +45,10 @@ Namespace Mitov.AudioLab
 
         Public Sub Start()
             If Pump.Enabled Then Return
-            If String.IsNullOrEmpty(Device.FileName) Then Throw New InvalidOperationException("No capture device: choose a WAV file with Devices, or name one in TURBOMONITOR_WAV.")
+            If String.IsNullOrEmpty(Device.FileName) Then
+                MessageBox.Show("No capture device: choose a WAV file with Devices, or name one in TURBOMONITOR_WAV.")
+                Return
+            End If
             Reader = New WaveFileReader(Device.FileName)
             FramesSent = 0
             Clock.Restart()

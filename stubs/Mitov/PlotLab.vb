@@ -103,6 +103,8 @@ Namespace Mitov.PlotLab
     End Class
 
     Partial Public Class Waterfall
+        ' How many of the latest spectra it keeps, each drawn as a band of the display's height.
+        Private Const Depth As Integer = 64
         Private ReadOnly Rows As New List(Of Double())
 
         Public Sub New(container As IContainer)
@@ -113,21 +115,23 @@ Namespace Mitov.PlotLab
             InputPin.Handler = AddressOf AddRow
         End Sub
 
-        ' Keeps as many of the latest spectra as the display has rows of pixels.
         Private Sub AddRow(data As Object)
             Rows.Insert(0, DirectCast(data, Mitov.SignalLab.RealBuffer).Data)
-            If Rows.Count > Math.Max(1, Height) Then Rows.RemoveAt(Rows.Count - 1)
+            If Rows.Count > Depth Then Rows.RemoveAt(Depth)
             Invalidate()
         End Sub
 
+        ' Each pixel of a row shows the largest level of the points under it, black to red to yellow.
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             e.Graphics.Clear(BackColor)
             If Rows.Count = 0 OrElse Width < 1 Then Return
             Dim top = Rows.Max(Function(row) row.Max())
             Dim pixels(Width * Rows.Count - 1) As Integer
             For r = 0 To Rows.Count - 1
+                Dim row = Rows(r)
                 For x = 0 To Width - 1
-                    Dim level = If(top > 0, Rows(r)(x * Rows(r).Length \ Width) / top, 0)
+                    Dim first = x * row.Length \ Width
+                    Dim level = If(top > 0, row.Skip(first).Take(Math.Max(1, (x + 1) * row.Length \ Width - first)).Max() / top, 0)
                     pixels(r * Width + x) = Color.FromArgb(CInt(255 * level), CInt(255 * level * level), 0).ToArgb()
                 Next
             Next
@@ -135,7 +139,9 @@ Namespace Mitov.PlotLab
                 Dim bits = image.LockBits(New Rectangle(0, 0, Width, Rows.Count), ImageLockMode.WriteOnly, PixelFormat.Format32bppArgb)
                 Marshal.Copy(pixels, 0, bits.Scan0, pixels.Length)
                 image.UnlockBits(bits)
-                e.Graphics.DrawImageUnscaled(image, 0, 0)
+                e.Graphics.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
+                e.Graphics.PixelOffsetMode = Drawing2D.PixelOffsetMode.Half
+                e.Graphics.DrawImage(image, New Rectangle(0, 0, Width, Rows.Count * Math.Max(1, Height \ Depth)))
             End Using
         End Sub
     End Class
