@@ -130,8 +130,11 @@ Namespace Mitov.PlotLab
             For r = 0 To Rows.Count - 1
                 Dim row = Rows(r)
                 For x = 0 To Width - 1
-                    Dim first = x * row.Length \ Width
-                    Dim level = If(top > 0, row.Skip(first).Take(Math.Max(1, (x + 1) * row.Length \ Width - first)).Max() / top, 0)
+                    Dim first = x * row.Length \ Width, level = row(first)
+                    For i = first + 1 To (x + 1) * row.Length \ Width - 1
+                        level = Math.Max(level, row(i))
+                    Next
+                    level = If(top > 0, level / top, 0)
                     pixels(r * Width + x) = Color.FromArgb(CInt(255 * level), CInt(255 * level * level), 0).ToArgb()
                 Next
             Next
