@@ -54,7 +54,8 @@ Namespace OpenWire
         ' "Name.Pin" or "Name.Pins(i)": the named component's sink pin.
         Private Shared Function FindSink(form As Object, name As String) As Proxy.SinkPin
             Dim parts = name.Split("."c, "("c, ")"c)
-            Dim owner = If(CObj(form.GetType().GetProperty(parts(0), Members)?.GetValue(form)), form.GetType().GetField(parts(0), Members).GetValue(form))
+            ' The form's WithEvents fields are properties.
+            Dim owner = form.GetType().GetProperty(parts(0), Members).GetValue(form)
             Dim pin = owner.GetType().GetProperty(parts(1)).GetValue(owner)
             If parts.Length > 2 Then Return DirectCast(pin, Proxy.PinList).Sink(CInt(parts(2)))
             Return DirectCast(pin, Proxy.SinkPin)
