@@ -108,10 +108,12 @@ Partial Public Class Form2
         bmp = New Bitmap(Screensave.Right - Screensave.Left, Screensave.Bottom - Screensave.Top)
         g = Graphics.FromImage(bmp)
         g.CopyFromScreen(New Point(Screensave.Left, Screensave.Top), Point.Empty, bmp.Size)
+        g.Dispose()
 
         'ROUTINE TO SAVE SCREENSHOT
 
         bmp.Save("Turbine.png")
+        bmp.Dispose()
 
         'OPEN THE SAVED SCREENSHOT
         Process.Start("Turbine.png")
@@ -267,12 +269,12 @@ Partial Public Class Form2
         FD.CheckPathExists = True
         FD.Title = "Save Compressor Spectrum Data"
 
-        ' The dialog result is not checked. Any exception inside the Try, including one from the
-        ' file name left after a cancel, shows the same message.
-        FD.ShowDialog(Me)
+        ' Cancel writes nothing. An exception inside the Try shows its own message.
+        If FD.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
 
+        Dim MSW As StreamWriter = Nothing
         Try
-            Dim MSW As StreamWriter = File.CreateText(FD.FileName)
+            MSW = File.CreateText(FD.FileName)
             MSW.WriteLine("#### Date / Time ####")
             MSW.WriteLine(TestDate.Text)
             MSW.WriteLine("#### Turbine Name ####")
@@ -307,7 +309,7 @@ Partial Public Class Form2
             MSW.WriteLine("#### Turbine Spectrum Data ####")
 
             For z As Integer = 1 To SampleSize2 - 1
-                Turbstr = ((Turbine.Channels(0).Data.GetDrawXData(z)) / SampleSize * Fnyquist) & "," & Turbine.Channels(0).Data.GetDrawYData(z)
+                Turbstr = ((Turbine.Channels(0).Data.GetDrawXData(z)) / SampleSize2 * Fnyquist) & "," & Turbine.Channels(0).Data.GetDrawYData(z)
                 MSW.WriteLine(Turbstr)  'Writes out x and y data
                 MSW.Flush()
             Next
@@ -332,7 +334,9 @@ Partial Public Class Form2
             MSW.Close()
             MsgBox("Write process has been completed. Click START Button to continue.")
         Catch ex As Exception
-            MsgBox("Error! Data Length Exceeded. Clear Data and try again. Click START Button to continue...")
+            MsgBox("Error! " & ex.Message & " Click START Button to continue...")
+        Finally
+            If MSW IsNot Nothing Then MSW.Close()
         End Try
 
     End Sub

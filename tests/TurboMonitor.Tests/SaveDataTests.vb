@@ -45,10 +45,10 @@ Public Class SaveDataTests
     End Sub
 
     <Fact>
-    Sub CancellingTheFileDialogLandsInTheCatch()
+    Sub CancellingTheFileDialogWritesNothingAndShowsNoMessage()
         Using form = OpenForm(), dialogs As New DialogAnswerer(Nothing)
             form.Button6.PerformClick()
-            Assert.Equal({"Save Compressor Spectrum Data", "Error! Data Length Exceeded. Clear Data and try again. Click START Button to continue..."}, dialogs.Answered)
+            Assert.Equal({"Save Compressor Spectrum Data"}, dialogs.Answered)
         End Using
     End Sub
 
