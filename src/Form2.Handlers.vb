@@ -94,20 +94,20 @@ Partial Public Class Form2
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim Screensave As RECT
-        Dim hDC As System.IntPtr
+        Dim WindowRect As RECT
+        Dim hWnd As System.IntPtr
         Dim bmp As Bitmap
         Dim g As Graphics
 
         ' This captures the bounds of the active window, so the screenshot covers whichever window
         ' is active, not the screen.
-        hDC = GetActiveWindow
-        GetWindowRect(hDC, Screensave)
+        hWnd = GetActiveWindow
+        GetWindowRect(hWnd, WindowRect)
 
         ' Width and height come from the edges, for example Right 900 - Left 100 gives 800 pixels.
-        bmp = New Bitmap(Screensave.Right - Screensave.Left, Screensave.Bottom - Screensave.Top)
+        bmp = New Bitmap(WindowRect.Right - WindowRect.Left, WindowRect.Bottom - WindowRect.Top)
         g = Graphics.FromImage(bmp)
-        g.CopyFromScreen(New Point(Screensave.Left, Screensave.Top), Point.Empty, bmp.Size)
+        g.CopyFromScreen(New Point(WindowRect.Left, WindowRect.Top), Point.Empty, bmp.Size)
         g.Dispose()
 
         'ROUTINE TO SAVE SCREENSHOT
@@ -261,8 +261,8 @@ Partial Public Class Form2
         Dim SampleSize3 As Integer = Comp_Response.Channels(0).Data.GetDrawSize
         Dim SampleSize4 As Integer = Turb_Response.Channels(0).Data.GetDrawSize
 
-        Dim SampleRAte2 As Double = AudioIn1.AudioFormat.SampleRate
-        Dim Fnyquist As Double = SampleRAte2 / 2
+        Dim SampleRate As Double = AudioIn1.AudioFormat.SampleRate
+        Dim Fnyquist As Double = SampleRate / 2
 
         Dim FD As New SaveFileDialog 'Object FD is the SaveFileDialog object
         FD.Filter = "CSV [*.csv*]|*.csv|All Files [*.*]|*.*"
