@@ -34,8 +34,8 @@ Partial Public Class Form2
         ' FFT order is the smallest power of two reaching half the sample rate divided by the
         ' resolution. For example, 44100 / 1 / 2 = 22050, and log2 of that is 14.43, so the order
         ' is 15. ComboBox1 must hold a whole number or Convert.ToUInt32 throws.
-        Fourier1.Order = Math.Ceiling(System.Math.Log10((Convert.ToUInt32(ComboBox1.Text) / Val(FreqRes.Text)) / 2) / Math.Log10(2))
-        Fourier2.Order = Math.Ceiling(System.Math.Log10((Convert.ToUInt32(ComboBox1.Text) / Val(FreqRes.Text)) / 2) / Math.Log10(2))
+        Fourier1.Order = Math.Ceiling(Math.Log10((Convert.ToUInt32(ComboBox1.Text) / Val(FreqRes.Text)) / 2) / Math.Log10(2))
+        Fourier2.Order = Math.Ceiling(Math.Log10((Convert.ToUInt32(ComboBox1.Text) / Val(FreqRes.Text)) / 2) / Math.Log10(2))
 
         ' Text matching no entry leaves the window type as it was.
         If FFTWindow.Text = "Rect" Then
@@ -129,14 +129,14 @@ Partial Public Class Form2
 
         ' TestFreq is shaft frequency in Hz, for example 60000 RPM / 60 = 1000.00. Setting it
         ' raises BearingFreq_TextChanged, which refreshes the bearing frequencies.
-        TestFreq.Text = Val(Val(RPM.Text) / 60).ToString("#0.#0")
-        RotorBalance.Text = Val(Val(TestFreq.Text)).ToString("#0.#0")
+        TestFreq.Text = (Val(RPM.Text) / 60).ToString("#0.#0")
+        RotorBalance.Text = Val(TestFreq.Text).ToString("#0.#0")
         ' This is twice the shaft frequency, for example 2000 Hz at 1000 Hz.
-        MechLoose.Text = Val(2 * Val(TestFreq.Text)).ToString("#0.#0")
+        MechLoose.Text = (2 * Val(TestFreq.Text)).ToString("#0.#0")
         ' This reads TestFreq.Text as just formatted, so blade pass uses the rounded shaft
         ' frequency. For example, 7 blades at 1000 Hz give 7000 Hz.
-        CompBladepass.Text = Val(Val(CompBlades.Text) * Val(TestFreq.Text)).ToString("#0.#0")
-        TurbineBladepass.Text = Val(Val(TurbineBlades.Text) * Val(TestFreq.Text)).ToString("#0.#0")
+        CompBladepass.Text = (Val(CompBlades.Text) * Val(TestFreq.Text)).ToString("#0.#0")
+        TurbineBladepass.Text = (Val(TurbineBlades.Text) * Val(TestFreq.Text)).ToString("#0.#0")
 
     End Sub
     Private Sub NumBalls_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumBalls.TextChanged
@@ -189,14 +189,14 @@ Partial Public Class Form2
     Private Sub CompBlades_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompBlades.TextChanged
         ' Only the compressor blade pass depends on this input, and the other values are refreshed
         ' from TestFreq.
-        RotorBalance.Text = Val(Val(TestFreq.Text)).ToString("#0.#0")
-        MechLoose.Text = Val(2 * Val(TestFreq.Text)).ToString("#0.#0")
-        CompBladepass.Text = Val(Val(CompBlades.Text) * Val(TestFreq.Text)).ToString("#0.#0")
+        RotorBalance.Text = Val(TestFreq.Text).ToString("#0.#0")
+        MechLoose.Text = (2 * Val(TestFreq.Text)).ToString("#0.#0")
+        CompBladepass.Text = (Val(CompBlades.Text) * Val(TestFreq.Text)).ToString("#0.#0")
     End Sub
     Private Sub TurbineBlades_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TurbineBlades.TextChanged
-        RotorBalance.Text = Val(Val(TestFreq.Text)).ToString("#0.#0")
-        MechLoose.Text = Val(2 * Val(TestFreq.Text)).ToString("#0.#0")
-        TurbineBladepass.Text = Val(Val(TurbineBlades.Text) * Val(TestFreq.Text)).ToString("#0.#0")
+        RotorBalance.Text = Val(TestFreq.Text).ToString("#0.#0")
+        MechLoose.Text = (2 * Val(TestFreq.Text)).ToString("#0.#0")
+        TurbineBladepass.Text = (Val(TurbineBlades.Text) * Val(TestFreq.Text)).ToString("#0.#0")
 
     End Sub
 
