@@ -4,7 +4,6 @@ Imports Mitov.AudioLab
 Imports Mitov.InstrumentLab
 Imports Mitov.PlotLab
 Imports Mitov.SignalLab
-Imports Mitov.PlotLabBasic
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
